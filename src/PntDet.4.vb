@@ -1,0 +1,216 @@
+Option Explicit On
+Partial Public Class PntDet
+    Inherits System.Windows.Forms.Form
+
+    Private Sub resection(sender As Object, e As EventArgs) Handles btnResectionSolve.Click
+
+        Try
+            ' This check must run before the CDbl conversions below, which throw on text that is
+            ' not a number.
+            isTextBoxEmpty()
+
+            If errors Then
+                Throw New Exception(invalidData)
+            End If
+
+            Dim XA As Double = CDbl(txtResectionXA.Text)
+            Dim YA As Double = CDbl(txtResectionYA.Text)
+            Dim XB As Double = CDbl(txtResectionXB.Text)
+            Dim YB As Double = CDbl(txtResectionYB.Text)
+            Dim XC As Double = CDbl(txtResectionXC.Text)
+            Dim YC As Double = CDbl(txtResectionYC.Text)
+            Dim B1 As Double = CDbl(txtResectionB1.Text)
+            Dim B2 As Double = CDbl(txtResectionB2.Text)
+
+            ' Coincident points would give a zero-length side and an undefined bearing.
+            If XA = XB And YA = YB Then
+                Throw New Exception("Координатите на точки A и B съвпадат")
+            End If
+
+            If XA = XC And YA = YC Then
+                Throw New Exception("Координатите на точки A и C съвпадат")
+            End If
+
+            If XC = XB And YC = YB Then
+                Throw New Exception("Координатите на точки C и B съвпадат")
+            End If
+
+            ' Only positivity is checked here, and there is no upper bound.
+            If B1 <= 0 Or B2 <= 0 Then
+                Throw New Exception("Невалидни стойности за ъглите B1 и B2")
+            End If
+
+            Dim AaA, AbA, S1A, S2A As Double
+            Dim DB, D1B, DC, D2C As Double
+            Dim SB, S1B, S2B, SC, S2C, S1C As Double
+            Dim X1 As Double
+            Dim X2 As Double
+            Dim y1 As Double
+            Dim y2 As Double
+            Dim XP As Double
+            Dim yP As Double
+            ' Ъгли при т.A
+            Dim BB1 As Double = angle.headingAngle((YC - YA), (XC - XA))
+            AaA = System.Math.Sqrt((System.Math.Pow((YC - YA), 2) + System.Math.Pow((XC - XA), 2)))
+            ' Angles are in grads (400 per circle), and the result is wrapped into 0..400. For
+            ' example, BB1 = 50 and B2 = 80 give -30 + 400 = 370.
+            AbA = If(BB1 - B2 < 0, BB1 - B2 + 400, BB1 - B2)
+            ' Adding or subtracting 200 reverses the bearing, giving the back bearing from C
+            ' towards A.
+            S1A = If(BB1 < 200, BB1 + 200, BB1 - 200)
+            S2A = If(S1A + B1 > 400, S1A + B1 - 400, S1A + B1)
+            ' Дължини при т.А
+            DB = CDbl(AaA * System.Math.Sin(angle.toRad(B1)) / System.Math.Sin(angle.toRad(B1 + B2)))
+            D1B = CDbl(AaA * System.Math.Sin(angle.toRad(B2)) / System.Math.Sin(angle.toRad(B1 + B2)))
+            X1 = CDbl(XA + DB * System.Math.Cos(angle.toRad(AbA)))
+            y1 = CDbl(YA + DB * System.Math.Sin(angle.toRad(AbA)))
+            X2 = CDbl(XC + D1B * System.Math.Cos(angle.toRad(S2A)))
+            y2 = CDbl(YC + D1B * System.Math.Sin(angle.toRad(S2A)))
+            ' P is taken as the mean of the estimates from A and from C, so that their small
+            ' differences cancel.
+            XP = (X1 + X2) / 2
+            yP = (y1 + y2) / 2
+            ' Ъгли при т.B
+            Dim BB2 As Double = angle.headingAngle((YB - yP), (XB - XP))
+            S1B = If(S2A < 200, S2A + 200, S2A - 200)
+            S2B = If(BB2 - S1B < 0, BB2 - S1B + 400, BB2 - S1B)
+            ' Ъгли при т.С
+            SC = If(AbA < 200, AbA + 200, AbA - 200)
+            S2C = If(SC - BB2 < 0, SC - BB2 + 400, SC - BB2)
+            SB = If(BB1 + S2B > 400, BB1 + S2B - 400, BB1 + S2B)
+            S1C = If(S1A - S2C < 0, S1A - S2C + 400, S1A - S2C)
+            ' Дължини
+            DC = CDbl(AaA * System.Math.Sin(angle.toRad(S2C)) / System.Math.Sin(angle.toRad(B1 + B2)))
+            D2C = CDbl(AaA * System.Math.Sin(angle.toRad(S2B)) / System.Math.Sin(angle.toRad(B1 + B2)))
+            ' Coordinates of P
+            X1 = CDbl(XA + DC * System.Math.Cos(angle.toRad(SB)))
+            y1 = CDbl(YA + DC * System.Math.Sin(angle.toRad(SB)))
+            X2 = CDbl(XC + D2C * System.Math.Cos(angle.toRad(S1C)))
+            y2 = CDbl(YC + D2C * System.Math.Sin(angle.toRad(S1C)))
+            XP = (X1 + X2) / 2
+            yP = (y1 + y2) / 2
+
+            txtResectionXP.Text = FormatNumber(XP, 3, TriState.True)
+            txtResectionYP.Text = FormatNumber(yP, 3, TriState.True)
+
+            If chkResectionMp.Checked Then
+                ' CInt rounds fractional input, and text that is not a number throws, which the
+                ' Catch reports.
+                Dim n As Integer = CInt(txtResectionMB.Text)
+
+                Dim S1 As Double = angle.headingAngle((yP - YA), (XP - XA))
+                Dim S2 As Double = angle.headingAngle((yP - YB), (XP - XB))
+                Dim S3 As Double = angle.headingAngle((yP - YC), (XP - XC))
+
+                ' Дефиниране на елементите на уравненията на поправките
+                Dim coefA1 As Double = ro / System.Math.Sqrt(System.Math.Pow((XP - XB), 2) + System.Math.Pow((yP - YB), 2)) * System.Math.Sin(angle.toRad(S2)) - ro / System.Math.Sqrt(System.Math.Pow((XP - XA), 2) + System.Math.Pow((yP - YA), 2)) * System.Math.Sin(angle.toRad(S1))
+                Dim coefA2 As Double = ro / System.Math.Sqrt(System.Math.Pow((XP - XC), 2) + System.Math.Pow((yP - YC), 2)) * System.Math.Sin(angle.toRad(S3)) - ro / System.Math.Sqrt(System.Math.Pow((XP - XB), 2) + System.Math.Pow((yP - YB), 2)) * System.Math.Sin(angle.toRad(S2))
+                Dim coefB1 As Double = (ro / System.Math.Sqrt(System.Math.Pow((XP - XB), 2) + System.Math.Pow((yP - YB), 2)) * System.Math.Cos(angle.toRad(S2)) - ro / System.Math.Sqrt(System.Math.Pow((XP - XA), 2) + System.Math.Pow((yP - YA), 2)) * System.Math.Cos(angle.toRad(S1))) * -1
+                Dim coefB2 As Double = (ro / System.Math.Sqrt(System.Math.Pow((XP - XC), 2) + System.Math.Pow((yP - YC), 2)) * System.Math.Cos(angle.toRad(S3)) - ro / System.Math.Sqrt(System.Math.Pow((XP - XB), 2) + System.Math.Pow((yP - YB), 2)) * System.Math.Cos(angle.toRad(S2))) * -1
+                ' P is the determinant of the two correction equations. If it is zero, the Double
+                ' divisions below give Infinity or NaN rather than an exception.
+                Dim P As Double = coefA1 * coefB2 - coefA2 * coefB1
+
+                ' Mx = |n|·sqrt(coefB1² + coefB2²)/|P|. For example, coefB1 = 3, coefB2 = 4, P =
+                ' 10 and n = 2 give Mx = 1.
+                Dim Mx As Double = System.Math.Sqrt((1.0 / System.Math.Pow(P, 2)) * (System.Math.Pow(coefB1, 2) + System.Math.Pow(coefB2, 2)) * System.Math.Pow(n, 2))
+                Dim [My] As Double = System.Math.Sqrt((1.0 / System.Math.Pow(P, 2)) * (System.Math.Pow(coefA1, 2) + System.Math.Pow(coefA2, 2)) * System.Math.Pow(n, 2))
+                Dim Mp As Double = System.Math.Sqrt((1.0 / System.Math.Pow(P, 2)) * (System.Math.Pow(coefA1, 2) + System.Math.Pow(coefA2, 2) + System.Math.Pow(coefB1, 2) + System.Math.Pow(coefB2, 2)) * System.Math.Pow(n, 2))
+                txtResectionMx.Text = FormatNumber(Mx, 2, TriState.True)
+                txtResectionMy.Text = FormatNumber([My], 2, TriState.True)
+                txtResectionMp.Text = FormatNumber(Mp, 2, TriState.True)
+            Else
+                ' These fields are cleared so that error estimates from an earlier run are not
+                ' shown beside the new point.
+                txtResectionMx.Clear()
+                txtResectionMy.Clear()
+                txtResectionMp.Clear()
+            End If
+
+        Catch ex As Exception
+            ' A failure after XP/yP are written leaves new coordinates beside the previous error
+            ' estimates.
+            MsgBox(ex.Message, , defaultError)
+        End Try
+    End Sub
+
+    Private Sub direct(sender As Object, e As EventArgs) Handles btnDirectSolve.Click
+
+        Try
+            isTextBoxEmpty()
+
+            If errors Then
+                Throw New Exception(invalidData)
+            End If
+
+            Dim dblDirectXA As Double = CDbl(txtDirectXA.Text)
+            Dim dblDirectYA As Double = CDbl(txtDirectYA.Text)
+            Dim dblDirectSAB As Double = CDbl(txtDirectSAB.Text)
+            Dim dblDirectAAB As Double = CDbl(txtDirectAAB.Text)
+
+            If dblDirectSAB <= 0 Then
+                Throw New Exception("Невалидна стойност за страната AB")
+            End If
+
+            ' Both ends of the range are accepted, so 0 and 400 give the same direction.
+            If dblDirectAAB < 0 Or dblDirectAAB > 400 Then
+                Throw New Exception("Невалидна стойност за посочния ъгъл A на страната AB")
+            End If
+
+            ' X follows the cosine and Y the sine of the bearing, matching the (dY, dX) argument
+            ' order passed to headingAngle.
+            Dim dblXB As Double = dblDirectXA + dblDirectSAB * System.Math.Cos(angle.toRad(dblDirectAAB))
+            Dim dblYB As Double = dblDirectYA + dblDirectSAB * System.Math.Sin(angle.toRad(dblDirectAAB))
+
+            txtDirectXB.Text = FormatNumber(dblXB, 3, TriState.True)
+            txtDirectYB.Text = FormatNumber(dblYB, 3, TriState.True)
+
+        Catch ex As Exception
+            MsgBox(ex.Message, , defaultError)
+        End Try
+
+    End Sub
+
+    Private Sub reverse(sender As Object, e As EventArgs) Handles ReverseSolveButton.Click
+
+        Try
+            isTextBoxEmpty()
+
+            If errors Then
+                Throw New Exception(invalidData)
+            End If
+
+            Dim dblReverseXA As Double = CDbl(txtReverseXA.Text)
+            Dim dblReverseYA As Double = CDbl(txtReverseYA.Text)
+            Dim dblReverseXB As Double = CDbl(txtReverseXB.Text)
+            Dim dblReverseYB As Double = CDbl(txtReverseYB.Text)
+
+            If dblReverseXA = dblReverseXB And dblReverseYA = dblReverseYB Then
+                Throw New Exception("Координатите на точки A и B съвпадат")
+            End If
+
+            Dim dblSAB As Double = CDbl(System.Math.Sqrt(System.Math.Pow((dblReverseXB - dblReverseXA), 2) + System.Math.Pow((dblReverseYB - dblReverseYA), 2)))
+            Dim dblAAB As Double = angle.headingAngle((dblReverseYB - dblReverseYA), (dblReverseXB - dblReverseXA))
+
+            txtReverseSAB.Text = FormatNumber(dblSAB, 3, TriState.True)
+            ' Distance is shown to 3 decimals and the bearing to 4.
+            txtReverseAAB.Text = FormatNumber(dblAAB, 4, TriState.True)
+
+        Catch ex As Exception
+            MsgBox(ex.Message, , defaultError)
+        End Try
+
+    End Sub
+
+    Private Sub GooglePlus_Click(sender As Object, e As EventArgs) Handles lblGooglePlus.Click
+
+        Try
+            Dim urlstr As String = "https://plus.google.com/100000000000000000000"
+            System.Diagnostics.Process.Start(urlstr)
+        Catch ex As Exception
+            MsgBox(ex.Message, , defaultError)
+        End Try
+
+    End Sub
+
+End Class
