@@ -105,6 +105,24 @@ Namespace My.Resources
             End Get
         End Property
 
+        Friend ReadOnly Property ResectionImage() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("ResectionImage", resourceCulture), System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property права_засечка() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("права_засечка", resourceCulture), System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property линейна_засечка() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("линейна_засечка", resourceCulture), System.Drawing.Bitmap)
+            End Get
+        End Property
+
         Friend ReadOnly Property warning() As String
             Get
                 Return ResourceManager.GetString("warning", resourceCulture)
