@@ -8,7 +8,7 @@ Partial Public Class Main
     ''' <summary>
     ''' Подпрограма за изчисляванена координатите на точка в секущ напред.
     ''' </summary>
-    Private Sub intersection()
+    Private Sub intersection() Handles btnIntersectionSolve.Click
         Try
             Dim a, b, e, o As Double, x, y, z As Double
             Dim temp As Double, mB As Integer, ma As Double
@@ -88,7 +88,7 @@ Partial Public Class Main
     ''' <summary>
     ''' Подпрограма за изчисляванена координатите на точка в дъга през две точки.
     ''' </summary>
-    Private Sub arcSection()
+    Private Sub arcSection() Handles btnArcSectionSolve.Click
         Try
             Dim a, b, e, o As Double, x, y, z, g, k As Double
             Dim m, p, m3 As Double

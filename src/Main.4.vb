@@ -7,7 +7,7 @@ Partial Public Class Main
     ''' Обратная геодезическая задача.
     ''' </summary>
     ''' <remarks>На входе - координаты точек A, B. На выходе - длина стороны AB и дирекционный угол AB.</remarks>
-    Private Sub reverse()
+    Private Sub reverse() Handles btnReverseSolve.Click
         ' Any failure below, including a Double.Parse format error, ends here in the Catch and is
         ' shown as a message box. Nothing is rethrown.
         Try
@@ -35,7 +35,7 @@ Partial Public Class Main
     ''' Прямая геодезическая задача.
     ''' </summary>
     ''' <remarks>На входе - координаты точки A, значение стороны AB, и дирекционный угол AB. На выходе - координаты точки B.</remarks>
-    Private Sub direct()
+    Private Sub direct() Handles btnDirectSolve.Click
         Try
             isTextBoxEmpty()
             If errors Then Throw New Exception(My.Resources.invalidInputData)
@@ -61,7 +61,7 @@ Partial Public Class Main
     ''' Задача обратной засечки.
     ''' </summary>
     ''' <remarks>На входе - координаты точек A, B, C и углы, измеренные на новой точке. На выходе - координаты новой точки P.</remarks>
-    Private Sub resection()
+    Private Sub resection() Handles btnResectionSolve.Click
         ' P is computed in two passes. Each pass takes one estimate from A and one from C and
         ' averages them. The second pass uses the first estimate to get the angles at A and B.
         Try

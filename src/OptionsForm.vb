@@ -6,7 +6,7 @@ Partial Public Class Options
     Private Sub closeForm() Handles btnClose.Click
         Try
             ' The form has no control box, so this button is its visible way to close.
-            Me.Dispose()
+            Me.Close()
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, My.Resources.warning)
         End Try
