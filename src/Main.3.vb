@@ -11,7 +11,7 @@ Partial Public Class Main
     Private Sub intersection() Handles btnIntersectionSolve.Click
         Try
             Dim a, b, e, o As Double, x, y, z As Double
-            Dim temp As Double, mB As Integer, ma As Double
+            Dim temp As Double, mB As Double, ma As Double
             Dim known(3) As Point
             Dim KnownX As Point
             Dim KnownB As Point
@@ -71,9 +71,7 @@ Partial Public Class Main
             ' No digit grouping and no parentheses for negatives.
             txtIntersectionYP.Text = FormatNumber(known(2).Y, cfg.cDecimalPlaces, TriState.True, TriState.False, TriState.False)
             If chkIntersectionAccuracyAnalysis.Checked = True Then
-                ' Only whole numbers are accepted here. A fraction throws and is reported by the
-                ' Catch like any other input error.
-                mB = Integer.Parse(txtIntersectionMB.Text)
+                mB = Double.Parse(txtIntersectionMB.Text)
                 ' The error grows as sin(e) shrinks, so a narrow angle at P inflates it. e stays
                 ' above zero because y+z < 200 was checked.
                 ma = mB / (ro * Sin(angle.toRad(e))) * Sqrt(x ^ 2 + m1 ^ 2) * multiplier(cfg.aaDimension)

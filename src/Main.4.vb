@@ -71,7 +71,7 @@ Partial Public Class Main
             Dim _locationAngleC, _locationAngleD As Double
             Dim dS_db1, dS_db2, _locationAngleB, _locationAngleA As Double
             Dim errorP, errorX, errorY As Double
-            Dim _instrumentHeight As Integer
+            Dim _instrumentHeight As Double
             Dim k As Double
             Dim pointA, pointB, pointC As PointDetermination.Point, pointD(3) As PointDetermination.Point
             Dim pointD1(3) As PointDetermination.Point
@@ -134,8 +134,7 @@ Partial Public Class Main
             txtResectionXP.Text = FormatNumber(pointD1(2).x, cfg.cDecimalPlaces, TriState.True, TriState.False, TriState.False)
             txtResectionYP.Text = FormatNumber(pointD1(2).y, cfg.cDecimalPlaces, TriState.True, TriState.False, TriState.False)
             If chkResectionAccuracyAnalysis.Checked Then
-                ' Integer.Parse throws on a fractional value, which ends in the Catch.
-                _instrumentHeight = Integer.Parse(txtResectionMB.Text)
+                _instrumentHeight = Double.Parse(txtResectionMB.Text)
                 _directionAnglePA = angle.headingAngle(pointD1(2).y - pointA.y, pointD1(2).x - pointA.x)
                 _directionAnglePB = angle.headingAngle(pointD1(2).y - pointB.y, pointD1(2).x - pointB.x)
                 _directionAnglePC = angle.headingAngle(pointD1(2).y - pointC.y, pointD1(2).x - pointC.x)

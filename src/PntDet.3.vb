@@ -194,7 +194,7 @@ Partial Public Class PntDet
             Dim [TO] As Double = (ToAO + ToBO) / 2
 
             Dim MO As Double
-            Dim txtMB As Integer
+            Dim txtMB As Double
 
             ' Coordinates are written before the error part, so a bad mB entry still leaves the
             ' new point shown.
@@ -202,7 +202,6 @@ Partial Public Class PntDet
             txtIntersectionYP.Text = FormatNumber([TO], 3, TriState.True, TriState.False, TriState.False)
 
             If chkIntersectionMp.Checked Then
-                ' Declared Integer, so the entered value is rounded to a whole number before use.
                 txtMB = txtIntersectionMB.Text
 
                 ' mB is divided by ro to turn the angle error into radians before scaling by

@@ -94,9 +94,8 @@ Partial Public Class PntDet
             txtResectionYP.Text = FormatNumber(yP, 3, TriState.True)
 
             If chkResectionMp.Checked Then
-                ' CInt rounds fractional input, and text that is not a number throws, which the
-                ' Catch reports.
-                Dim n As Integer = CInt(txtResectionMB.Text)
+                ' Text that is not a number throws, which the Catch reports.
+                Dim n As Double = CDbl(txtResectionMB.Text)
 
                 Dim S1 As Double = angle.headingAngle((yP - YA), (XP - XA))
                 Dim S2 As Double = angle.headingAngle((yP - YB), (XP - XB))

@@ -186,6 +186,9 @@ Public Class PointDetermination
         c_x_y(0).y = pntA.y + (sAP2 * Math.Sin(A.toRad(a_Cp)))
         c_x_y(1).x = pntC.x + (sCP2 * Math.Cos(A.toRad(a_BpB2))) 'четвертое решение задачи обратной засечки
         c_x_y(1).y = pntC.y + (sCP2 * Math.Sin(A.toRad(a_BpB2)))
+        ' The midpoint of the third and fourth solutions is the point whose errors are estimated.
+        c_x_y(2).x = (c_x_y(0).x + c_x_y(1).x) * 0.5
+        c_x_y(2).y = (c_x_y(0).y + c_x_y(1).y) * 0.5
 
         Dim a_AP2 As Double = A.headingAngle(c_x_y(2).y - pntA.y, c_x_y(2).x - pntA.x)
         Dim a_BP2 As Double = A.headingAngle(c_x_y(2).y - pntB.y, c_x_y(2).x - pntB.x)

@@ -1,3 +1,4 @@
+Imports System.Reflection
 Imports PntDet.PointDetermination
 Imports Xunit
 
@@ -36,6 +37,21 @@ Public Class PointDeterminationTests
     Public Sub ArcSectionRejectsSidesThatCannotCloseATriangle()
         Dim ex = Assert.Throws(Of Exception)(Sub() solver.arcSection(Pnt(0, 0), Pnt(0, 10), 3, 4, 5, 3))
         Assert.Equal("Точките A, B и P не са върхове на триъгълник", ex.Message)
+    End Sub
+
+    ''' <summary>
+    ''' resection is Private: it is called as the class holds it, and gives the main window's
+    ''' point and errors (MainTests) for the same data.
+    ''' </summary>
+    <Fact>
+    Public Sub ResectionFindsPointAndItsErrorsAtThatPoint()
+        Dim resection = GetType(PntDet.PointDetermination).GetMethod("resection", BindingFlags.NonPublic Or BindingFlags.Instance)
+        Dim res = DirectCast(resection.Invoke(solver, New Object() {Pnt(500, 200), Pnt(700, 900), Pnt(100, 800), 42.6415, 38.898, 10}), Result)
+        Assert.Equal(50, res.x, 2)
+        Assert.Equal(100, res.y, 2)
+        Assert.Equal(28.96, res.m_x, 2)
+        Assert.Equal(13.22, res.m_y, 2)
+        Assert.Equal(31.83, res.m_p, 2)
     End Sub
 
 End Class
