@@ -65,17 +65,17 @@ Partial Public Class Main
         ' P is computed in two passes. Each pass takes one estimate from A and one from C and
         ' averages them. The second pass uses the first estimate to get the angles at A and B.
         Try
-            Dim dF_da, dF_db, _directionAngleAC, _directionAngleCP, _directionAngleAD, _directionAngleCS, _directionAngleBP, _directionAngleCD As Double
-            Dim _directionAngleAS, _directionAngleDB, _directionAngleBS As Double
+            Dim dF_da, dF_db, _directionAngleAC, _directionAngleAD, _directionAngleAD1, _directionAngleCA, _directionAngleCD, _directionAngleCD1 As Double
+            Dim _directionAngleDA, _directionAngleDB, _directionAngleDC As Double
             Dim _directionAnglePA, _directionAnglePB, _directionAnglePC As Double
-            Dim _locationAngleC, _locationAngleD As Double
+            Dim _locationAngleB1, _locationAngleB2 As Double
             Dim dS_db1, dS_db2, _locationAngleB, _locationAngleA As Double
             Dim errorP, errorX, errorY As Double
-            Dim _instrumentHeight As Double
+            Dim mB As Double
             Dim k As Double
             Dim pointA, pointB, pointC As PointDetermination.Point, pointD(3) As PointDetermination.Point
             Dim pointD1(3) As PointDetermination.Point
-            Dim _lineDP, _lineAB, _lineAD, _lineDS, _lineCD As Double
+            Dim _lineAC, _lineAD, _lineAD1, _lineCD, _lineCD1 As Double
             isTextBoxEmpty()
             If errors Then Throw New Exception(My.Resources.invalidInputData)
             pointA.x = Double.Parse(txtResectionXA.Text)
@@ -84,48 +84,47 @@ Partial Public Class Main
             pointB.y = Double.Parse(txtResectionYB.Text)
             pointC.x = Double.Parse(txtResectionXC.Text)
             pointC.y = Double.Parse(txtResectionYC.Text)
-            _locationAngleC = Double.Parse(txtResectionB1.Text)
-            _locationAngleD = Double.Parse(txtResectionB2.Text)
+            _locationAngleB1 = Double.Parse(txtResectionB1.Text)
+            _locationAngleB2 = Double.Parse(txtResectionB2.Text)
             If pointA.x = pointB.x And pointA.y = pointB.y Then Throw New Exception(String.Format(My.Resources.equivalentPoints, "A", "B"))
             If pointA.x = pointC.x And pointA.y = pointC.y Then Throw New Exception(String.Format(My.Resources.equivalentPoints, "A", "C"))
             If pointC.x = pointB.x And pointC.y = pointB.y Then Throw New Exception(String.Format(My.Resources.equivalentPoints, "C", "B"))
             ' Only zero and negative angles are rejected here. No upper limit is checked.
-            If _locationAngleC <= 0 Or _locationAngleD <= 0 Then Throw New Exception(My.Resources.invalidAngleValue)
+            If _locationAngleB1 <= 0 Or _locationAngleB2 <= 0 Then Throw New Exception(My.Resources.invalidAngleValue)
             _directionAngleAC = angle.headingAngle(pointC.y - pointA.y, pointC.x - pointA.x)
-            ' This holds the length of A–C, which is the base for the sine rule below.
-            _lineDP = Sqrt((pointC.y - pointA.y) ^ 2 + (pointC.x - pointA.x) ^ 2)
+            _lineAC = Sqrt((pointC.y - pointA.y) ^ 2 + (pointC.x - pointA.x) ^ 2)
             ' The difference is wrapped into 0..400 by adding 400 when it is negative.
-            _directionAngleCP = (If(_directionAngleAC - _locationAngleD < 0, _directionAngleAC - _locationAngleD + 400, _directionAngleAC - _locationAngleD))
+            _directionAngleAD = (If(_directionAngleAC - _locationAngleB2 < 0, _directionAngleAC - _locationAngleB2 + 400, _directionAngleAC - _locationAngleB2))
             ' The reverse bearing is the forward bearing plus or minus 200.
-            _directionAngleCS = (If(_directionAngleAC < 200, _directionAngleAC + 200, _directionAngleAC - 200))
+            _directionAngleCA = (If(_directionAngleAC < 200, _directionAngleAC + 200, _directionAngleAC - 200))
             ' Only sums greater than 400 are wrapped, so a sum of exactly 400 stays 400.
-            _directionAngleBP = (If(_directionAngleCS + _locationAngleC > 400, _directionAngleCS + _locationAngleC - 400, _directionAngleCS + _locationAngleC))
+            _directionAngleCD = (If(_directionAngleCA + _locationAngleB1 > 400, _directionAngleCA + _locationAngleB1 - 400, _directionAngleCA + _locationAngleB1))
             ' The sine rule is applied to the triangle formed by the base A–C and the two measured
             ' angles.
-            _lineAB = _lineDP * Sin(angle.toRad(_locationAngleC)) / Sin(angle.toRad(_locationAngleC + _locationAngleD))
-            _lineDS = _lineDP * Sin(angle.toRad(_locationAngleD)) / Sin(angle.toRad(_locationAngleC + _locationAngleD))
+            _lineAD = _lineAC * Sin(angle.toRad(_locationAngleB1)) / Sin(angle.toRad(_locationAngleB1 + _locationAngleB2))
+            _lineCD = _lineAC * Sin(angle.toRad(_locationAngleB2)) / Sin(angle.toRad(_locationAngleB1 + _locationAngleB2))
             '| Ход 1 |'
-            pointD(0).x = pointA.x + _lineAB * Cos(angle.toRad(_directionAngleCP))
-            pointD(0).y = pointA.y + _lineAB * Sin(angle.toRad(_directionAngleCP))
-            pointD(1).x = pointC.x + _lineDS * Cos(angle.toRad(_directionAngleBP))
-            pointD(1).y = pointC.y + _lineDS * Sin(angle.toRad(_directionAngleBP))
+            pointD(0).x = pointA.x + _lineAD * Cos(angle.toRad(_directionAngleAD))
+            pointD(0).y = pointA.y + _lineAD * Sin(angle.toRad(_directionAngleAD))
+            pointD(1).x = pointC.x + _lineCD * Cos(angle.toRad(_directionAngleCD))
+            pointD(1).y = pointC.y + _lineCD * Sin(angle.toRad(_directionAngleCD))
             ' Pass 1 result: the midpoint of the estimates from A and from C.
             pointD(2).x = (pointD(0).x + pointD(1).x) * 0.5
             pointD(2).y = (pointD(0).y + pointD(1).y) * 0.5
             '| Ход 2 |'
             _directionAngleDB = angle.headingAngle(pointB.y - pointD(2).y, pointB.x - pointD(2).x)
-            _directionAngleBS = (If(_directionAngleBP < 200, _directionAngleBP + 200, _directionAngleBP - 200))
-            _locationAngleB = (If(_directionAngleDB - _directionAngleBS < 0, _directionAngleDB - _directionAngleBS + 400, _directionAngleDB - _directionAngleBS))
-            _directionAngleAS = (If(_directionAngleCP < 200, _directionAngleCP + 200, _directionAngleCP - 200))
-            _locationAngleA = (If(_directionAngleAS - _directionAngleDB < 0, _directionAngleAS - _directionAngleDB + 400, _directionAngleAS - _directionAngleDB))
-            _directionAngleAD = (If(_directionAngleAC + _locationAngleB > 400, _directionAngleAC + _locationAngleB - 400, _directionAngleAC + _locationAngleB))
-            _directionAngleCD = (If(_directionAngleCS - _locationAngleA < 0, _directionAngleCS - _locationAngleA + 400, _directionAngleCS - _locationAngleA))
-            _lineAD = _lineDP * Sin(angle.toRad(_locationAngleA)) / Sin(angle.toRad(_locationAngleC + _locationAngleD))
-            _lineCD = _lineDP * Sin(angle.toRad(_locationAngleB)) / Sin(angle.toRad(_locationAngleC + _locationAngleD))
-            pointD1(0).x = pointA.x + _lineAD * Cos(angle.toRad(_directionAngleAD))
-            pointD1(0).y = pointA.y + _lineAD * Sin(angle.toRad(_directionAngleAD))
-            pointD1(1).x = pointC.x + _lineCD * Cos(angle.toRad(_directionAngleCD))
-            pointD1(1).y = pointC.y + _lineCD * Sin(angle.toRad(_directionAngleCD))
+            _directionAngleDC = (If(_directionAngleCD < 200, _directionAngleCD + 200, _directionAngleCD - 200))
+            _locationAngleB = (If(_directionAngleDB - _directionAngleDC < 0, _directionAngleDB - _directionAngleDC + 400, _directionAngleDB - _directionAngleDC))
+            _directionAngleDA = (If(_directionAngleAD < 200, _directionAngleAD + 200, _directionAngleAD - 200))
+            _locationAngleA = (If(_directionAngleDA - _directionAngleDB < 0, _directionAngleDA - _directionAngleDB + 400, _directionAngleDA - _directionAngleDB))
+            _directionAngleAD1 = (If(_directionAngleAC + _locationAngleB > 400, _directionAngleAC + _locationAngleB - 400, _directionAngleAC + _locationAngleB))
+            _directionAngleCD1 = (If(_directionAngleCA - _locationAngleA < 0, _directionAngleCA - _locationAngleA + 400, _directionAngleCA - _locationAngleA))
+            _lineAD1 = _lineAC * Sin(angle.toRad(_locationAngleA)) / Sin(angle.toRad(_locationAngleB1 + _locationAngleB2))
+            _lineCD1 = _lineAC * Sin(angle.toRad(_locationAngleB)) / Sin(angle.toRad(_locationAngleB1 + _locationAngleB2))
+            pointD1(0).x = pointA.x + _lineAD1 * Cos(angle.toRad(_directionAngleAD1))
+            pointD1(0).y = pointA.y + _lineAD1 * Sin(angle.toRad(_directionAngleAD1))
+            pointD1(1).x = pointC.x + _lineCD1 * Cos(angle.toRad(_directionAngleCD1))
+            pointD1(1).y = pointC.y + _lineCD1 * Sin(angle.toRad(_directionAngleCD1))
             '| Итоговые координаты точки D |'
             pointD1(2).x = (pointD1(0).x + pointD1(1).x) * 0.5
             pointD1(2).y = (pointD1(0).y + pointD1(1).y) * 0.5
@@ -134,7 +133,7 @@ Partial Public Class Main
             txtResectionXP.Text = FormatNumber(pointD1(2).x, cfg.cDecimalPlaces, TriState.True, TriState.False, TriState.False)
             txtResectionYP.Text = FormatNumber(pointD1(2).y, cfg.cDecimalPlaces, TriState.True, TriState.False, TriState.False)
             If chkResectionAccuracyAnalysis.Checked Then
-                _instrumentHeight = Double.Parse(txtResectionMB.Text)
+                mB = Double.Parse(txtResectionMB.Text)
                 _directionAnglePA = angle.headingAngle(pointD1(2).y - pointA.y, pointD1(2).x - pointA.x)
                 _directionAnglePB = angle.headingAngle(pointD1(2).y - pointB.y, pointD1(2).x - pointB.x)
                 _directionAnglePC = angle.headingAngle(pointD1(2).y - pointC.y, pointD1(2).x - pointC.x)
@@ -145,11 +144,11 @@ Partial Public Class Main
                 ' k is the determinant of the two-by-two system made of the four coefficients. All
                 ' three errors scale with 1/k, so they grow as k nears zero.
                 k = dF_da * dS_db2 - dF_db * dS_db1
-                errorX = Sqrt(1 / (k ^ 2) * (dS_db1 ^ 2 + dS_db2 ^ 2) * _instrumentHeight ^ 2) * multiplier(cfg.aaDimension)
-                errorY = Sqrt(1 / (k ^ 2) * (dF_da ^ 2 + dF_db ^ 2) * _instrumentHeight ^ 2) * multiplier(cfg.aaDimension)
+                errorX = Sqrt(1 / (k ^ 2) * (dS_db1 ^ 2 + dS_db2 ^ 2) * mB ^ 2) * multiplier(cfg.aaDimension)
+                errorY = Sqrt(1 / (k ^ 2) * (dF_da ^ 2 + dF_db ^ 2) * mB ^ 2) * multiplier(cfg.aaDimension)
                 ' Because the sum covers all four squared terms, this equals Sqrt(errorX ^ 2 +
                 ' errorY ^ 2).
-                errorP = Sqrt(1 / (k ^ 2) * (dF_da ^ 2 + dF_db ^ 2 + dS_db1 ^ 2 + dS_db2 ^ 2) * _instrumentHeight ^ 2) * multiplier(cfg.aaDimension)
+                errorP = Sqrt(1 / (k ^ 2) * (dF_da ^ 2 + dF_db ^ 2 + dS_db1 ^ 2 + dS_db2 ^ 2) * mB ^ 2) * multiplier(cfg.aaDimension)
                 txtResectionMx.Text = FormatNumber(errorX, cfg.aaDecimalPlaces, TriState.True, TriState.False, TriState.False)
                 txtResectionMy.Text = FormatNumber(errorY, cfg.aaDecimalPlaces, TriState.True, TriState.False, TriState.False)
                 txtResectionMp.Text = FormatNumber(errorP, cfg.aaDecimalPlaces, TriState.True, TriState.False, TriState.False)
