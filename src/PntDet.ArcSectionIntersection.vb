@@ -57,23 +57,23 @@ Partial Public Class PntDet
             ' Y with Sin.
             Dim azimuthAB As Double = angle.headingAngle(dY, dX)
 
-            'AP
-            Dim AP As Double = Sqrt((dY ^ 2) + (dX ^ 2))
+            'AB
+            Dim AB As Double = Sqrt((dY ^ 2) + (dX ^ 2))
 
             'Полупериметър
-            Dim s As Double = 0.5 * (SAPo + SBPo + AP)
+            Dim s As Double = 0.5 * (SAPo + SBPo + AB)
 
             'А/
-            Dim tanA As Double = 2 * angle.toGrad(Atan(Sqrt(((s - SAPo) * (s - AP)) / (s * (s - SBPo)))))
+            Dim A As Double = 2 * angle.toGrad(Atan(Sqrt(((s - SAPo) * (s - AB)) / (s * (s - SBPo)))))
 
             'B/
-            Dim B As Double = 2 * angle.toGrad(Atan(Sqrt(((s - SBPo) * (s - AP)) / (s * (s - SAPo)))))
+            Dim B As Double = 2 * angle.toGrad(Atan(Sqrt(((s - SBPo) * (s - AB)) / (s * (s - SAPo)))))
 
             'P/
-            Dim P As Double = 2 * angle.toGrad(Atan(Sqrt(((s - SAPo) * (s - SBPo)) / (s * (s - AP)))))
+            Dim P As Double = 2 * angle.toGrad(Atan(Sqrt(((s - SAPo) * (s - SBPo)) / (s * (s - AB)))))
 
             'Азимут на права от точка A през т. O
-            Dim Ao As Double = If(azimuthAB - tanA < 0, azimuthAB - tanA + 400, azimuthAB - tanA)
+            Dim Ao As Double = If(azimuthAB - A < 0, azimuthAB - A + 400, azimuthAB - A)
 
             'Азимут BA
             Dim azimuthBA As Double = If(azimuthAB < 200, azimuthAB + 200, azimuthAB - 200)
@@ -85,11 +85,11 @@ Partial Public Class PntDet
             ' Subtracting A from azimuth AB and adding B to azimuth BA fixes P on one side of AB,
             ' and the mirror point is never returned.
             Dim Xo As Double = Ax + SAPo * Cos(angle.toRad(Ao))
-            Dim [To] As Double = Ay + SAPo * Sin(angle.toRad(Ao))
+            Dim Yo As Double = Ay + SAPo * Sin(angle.toRad(Ao))
 
 
             Dim Xov As Double = Bx + SBPo * Cos(angle.toRad(Bo))
-            Dim Tov As Double = By + SBPo * Sin(angle.toRad(Bo))
+            Dim Yov As Double = By + SBPo * Sin(angle.toRad(Bo))
 
             'Изчисляване на средни кв. отн. грешки ако е избрана опцията
             If chkArcSectionMp.Checked Then
@@ -123,14 +123,14 @@ Partial Public Class PntDet
             End If
 
 
-            'ИЗЧИСЛЯВАНЕ НА Xo и To
+            'ИЗЧИСЛЯВАНЕ НА Xo и Yo
             Dim XoCenter As Double = (Xo + Xov) / 2
             ' The two computations of P differ only by rounding, so their mean is shown.
-            Dim ToCenter As Double = ([To] + Tov) / 2
+            Dim YoCenter As Double = (Yo + Yov) / 2
 
 
             txtArcSectionXP.Text = FormatNumber(XoCenter, 3, TriState.True, TriState.False, TriState.False)
-            txtArcSectionYP.Text = FormatNumber(ToCenter, 3, TriState.True, TriState.False, TriState.False)
+            txtArcSectionYP.Text = FormatNumber(YoCenter, 3, TriState.True, TriState.False, TriState.False)
 
 
         Catch ex As Exception
@@ -155,58 +155,58 @@ Partial Public Class PntDet
             Dim BXo As Double = txtIntersectionXB.Text
             Dim BYo As Double = txtIntersectionYB.Text
 
-            Dim Ao As Double = txtIntersectionB1.Text
-            Dim Bo As Double = txtIntersectionB2.Text
+            Dim B1 As Double = txtIntersectionB1.Text
+            Dim B2 As Double = txtIntersectionB2.Text
 
             If (AXo = BXo And AYo = BYo) Then
                 Throw New Exception("Координатите на точки A и B съвпадат")
             End If
             ' The angles must leave a positive third angle C, or Sin(C) below would be zero or
             ' negative.
-            If (Ao + Bo >= 200) Then
+            If (B1 + B2 >= 200) Then
                 Throw New Exception("(B1 + B2) >= 200")
             End If
-            If Ao <= 0 Or Bo <= 0 Then
+            If B1 <= 0 Or B2 <= 0 Then
                 Throw New Exception("Невалидни стойности за ъглите B1 и B2")
             End If
 
             'Алгоритъм
-            Dim Az1 As Double = angle.headingAngle(BYo - AYo, BXo - AXo)
+            Dim azimuthAB As Double = angle.headingAngle(BYo - AYo, BXo - AXo)
             Dim AB As Double = Sqrt(((BYo - AYo) ^ 2) + ((BXo - AXo) ^ 2))
 
-            Dim C As Double = 200 - (Ao + Bo)
+            Dim C As Double = 200 - (B1 + B2)
 
             ' Sine rule. For example, AB = 100 and B1 = B2 = 50 gon give C = 100 and AO = 70.711.
-            Dim AO_D As Double = (AB * Sin((angle.toRad(Bo)))) / Sin(angle.toRad(C))
-            Dim BO_D As Double = (AB * Sin((angle.toRad(Ao)))) / Sin(angle.toRad(C))
+            Dim AO_D As Double = (AB * Sin((angle.toRad(B2)))) / Sin(angle.toRad(C))
+            Dim BO_D As Double = (AB * Sin((angle.toRad(B1)))) / Sin(angle.toRad(C))
 
             ' Wraps the azimuth into the range 0 to 400.
-            Dim A1 As Double = If(Az1 - Ao < 0, Az1 - Ao + 400, Az1 - Ao)
-            Dim A2 As Double = If(Az1 < 200, Az1 + 200, Az1 - 200)
-            Dim A3 As Double = If((A2 + Bo) > 400, (A2 + Bo) - 400, A2 + Bo)
+            Dim Ao As Double = If(azimuthAB - B1 < 0, azimuthAB - B1 + 400, azimuthAB - B1)
+            Dim azimuthBA As Double = If(azimuthAB < 200, azimuthAB + 200, azimuthAB - 200)
+            Dim Bo As Double = If((azimuthBA + B2) > 400, (azimuthBA + B2) - 400, azimuthBA + B2)
 
-            Dim XoAO As Double = AXo + AO_D * Cos(angle.toRad(A1))
-            Dim ToAO As Double = AYo + AO_D * Sin(angle.toRad(A1))
-            Dim XoBO As Double = BXo + BO_D * Cos(angle.toRad(A3))
-            Dim ToBO As Double = BYo + BO_D * Sin(angle.toRad(A3))
+            Dim XoAO As Double = AXo + AO_D * Cos(angle.toRad(Ao))
+            Dim YoAO As Double = AYo + AO_D * Sin(angle.toRad(Ao))
+            Dim XoBO As Double = BXo + BO_D * Cos(angle.toRad(Bo))
+            Dim YoBO As Double = BYo + BO_D * Sin(angle.toRad(Bo))
 
             Dim XO As Double = (XoAO + XoBO) / 2
-            Dim [TO] As Double = (ToAO + ToBO) / 2
+            Dim YO As Double = (YoAO + YoBO) / 2
 
             Dim MO As Double
-            Dim txtMB As Double
+            Dim mB As Double
 
             ' Coordinates are written before the error part, so a bad mB entry still leaves the
             ' new point shown.
             txtIntersectionXP.Text = FormatNumber(XO, 3, TriState.True, TriState.False, TriState.False)
-            txtIntersectionYP.Text = FormatNumber([TO], 3, TriState.True, TriState.False, TriState.False)
+            txtIntersectionYP.Text = FormatNumber(YO, 3, TriState.True, TriState.False, TriState.False)
 
             If chkIntersectionMp.Checked Then
-                txtMB = txtIntersectionMB.Text
+                mB = txtIntersectionMB.Text
 
                 ' mB is divided by ro to turn the angle error into radians before scaling by
                 ' distance.
-                MO = txtMB / (ro * Sin(angle.toRad(C))) * Sqrt(Pow(AO_D, 2) + Pow(BO_D, 2))
+                MO = mB / (ro * Sin(angle.toRad(C))) * Sqrt(Pow(AO_D, 2) + Pow(BO_D, 2))
                 txtIntersectionMp.Text = FormatNumber(MO, 2, TriState.True, TriState.False, TriState.False)
 
             Else

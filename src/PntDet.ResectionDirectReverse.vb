@@ -40,9 +40,9 @@ Partial Public Class PntDet
                 Throw New Exception("Невалидни стойности за ъглите B1 и B2")
             End If
 
-            Dim AaA, AbA, S1A, S2A As Double
-            Dim DB, D1B, DC, D2C As Double
-            Dim SB, S1B, S2B, SC, S2C, S1C As Double
+            Dim AC, azimuthAP, azimuthCA, azimuthCP As Double
+            Dim AP, CP, AP2, CP2 As Double
+            Dim azimuthAP2, azimuthPC, anglePCB, azimuthPA, anglePBA, azimuthCP2 As Double
             Dim X1 As Double
             Dim X2 As Double
             Dim y1 As Double
@@ -50,43 +50,43 @@ Partial Public Class PntDet
             Dim XP As Double
             Dim yP As Double
             ' Ъгли при т.A
-            Dim BB1 As Double = angle.headingAngle((YC - YA), (XC - XA))
-            AaA = System.Math.Sqrt((System.Math.Pow((YC - YA), 2) + System.Math.Pow((XC - XA), 2)))
+            Dim azimuthAC As Double = angle.headingAngle((YC - YA), (XC - XA))
+            AC = System.Math.Sqrt((System.Math.Pow((YC - YA), 2) + System.Math.Pow((XC - XA), 2)))
             ' Angles are in grads (400 per circle), and the result is wrapped into 0..400. For
-            ' example, BB1 = 50 and B2 = 80 give -30 + 400 = 370.
-            AbA = If(BB1 - B2 < 0, BB1 - B2 + 400, BB1 - B2)
+            ' example, azimuthAC = 50 and B2 = 80 give -30 + 400 = 370.
+            azimuthAP = If(azimuthAC - B2 < 0, azimuthAC - B2 + 400, azimuthAC - B2)
             ' Adding or subtracting 200 reverses the bearing, giving the back bearing from C
             ' towards A.
-            S1A = If(BB1 < 200, BB1 + 200, BB1 - 200)
-            S2A = If(S1A + B1 > 400, S1A + B1 - 400, S1A + B1)
+            azimuthCA = If(azimuthAC < 200, azimuthAC + 200, azimuthAC - 200)
+            azimuthCP = If(azimuthCA + B1 > 400, azimuthCA + B1 - 400, azimuthCA + B1)
             ' Дължини при т.А
-            DB = CDbl(AaA * System.Math.Sin(angle.toRad(B1)) / System.Math.Sin(angle.toRad(B1 + B2)))
-            D1B = CDbl(AaA * System.Math.Sin(angle.toRad(B2)) / System.Math.Sin(angle.toRad(B1 + B2)))
-            X1 = CDbl(XA + DB * System.Math.Cos(angle.toRad(AbA)))
-            y1 = CDbl(YA + DB * System.Math.Sin(angle.toRad(AbA)))
-            X2 = CDbl(XC + D1B * System.Math.Cos(angle.toRad(S2A)))
-            y2 = CDbl(YC + D1B * System.Math.Sin(angle.toRad(S2A)))
+            AP = AC * System.Math.Sin(angle.toRad(B1)) / System.Math.Sin(angle.toRad(B1 + B2))
+            CP = AC * System.Math.Sin(angle.toRad(B2)) / System.Math.Sin(angle.toRad(B1 + B2))
+            X1 = XA + AP * System.Math.Cos(angle.toRad(azimuthAP))
+            y1 = YA + AP * System.Math.Sin(angle.toRad(azimuthAP))
+            X2 = XC + CP * System.Math.Cos(angle.toRad(azimuthCP))
+            y2 = YC + CP * System.Math.Sin(angle.toRad(azimuthCP))
             ' P is taken as the mean of the estimates from A and from C, so that their small
             ' differences cancel.
             XP = (X1 + X2) / 2
             yP = (y1 + y2) / 2
             ' Ъгли при т.B
-            Dim BB2 As Double = angle.headingAngle((YB - yP), (XB - XP))
-            S1B = If(S2A < 200, S2A + 200, S2A - 200)
-            S2B = If(BB2 - S1B < 0, BB2 - S1B + 400, BB2 - S1B)
+            Dim azimuthPB As Double = angle.headingAngle((YB - yP), (XB - XP))
+            azimuthPC = If(azimuthCP < 200, azimuthCP + 200, azimuthCP - 200)
+            anglePCB = If(azimuthPB - azimuthPC < 0, azimuthPB - azimuthPC + 400, azimuthPB - azimuthPC)
             ' Ъгли при т.С
-            SC = If(AbA < 200, AbA + 200, AbA - 200)
-            S2C = If(SC - BB2 < 0, SC - BB2 + 400, SC - BB2)
-            SB = If(BB1 + S2B > 400, BB1 + S2B - 400, BB1 + S2B)
-            S1C = If(S1A - S2C < 0, S1A - S2C + 400, S1A - S2C)
+            azimuthPA = If(azimuthAP < 200, azimuthAP + 200, azimuthAP - 200)
+            anglePBA = If(azimuthPA - azimuthPB < 0, azimuthPA - azimuthPB + 400, azimuthPA - azimuthPB)
+            azimuthAP2 = If(azimuthAC + anglePCB > 400, azimuthAC + anglePCB - 400, azimuthAC + anglePCB)
+            azimuthCP2 = If(azimuthCA - anglePBA < 0, azimuthCA - anglePBA + 400, azimuthCA - anglePBA)
             ' Дължини
-            DC = CDbl(AaA * System.Math.Sin(angle.toRad(S2C)) / System.Math.Sin(angle.toRad(B1 + B2)))
-            D2C = CDbl(AaA * System.Math.Sin(angle.toRad(S2B)) / System.Math.Sin(angle.toRad(B1 + B2)))
+            AP2 = AC * System.Math.Sin(angle.toRad(anglePBA)) / System.Math.Sin(angle.toRad(B1 + B2))
+            CP2 = AC * System.Math.Sin(angle.toRad(anglePCB)) / System.Math.Sin(angle.toRad(B1 + B2))
             ' Coordinates of P
-            X1 = CDbl(XA + DC * System.Math.Cos(angle.toRad(SB)))
-            y1 = CDbl(YA + DC * System.Math.Sin(angle.toRad(SB)))
-            X2 = CDbl(XC + D2C * System.Math.Cos(angle.toRad(S1C)))
-            y2 = CDbl(YC + D2C * System.Math.Sin(angle.toRad(S1C)))
+            X1 = XA + AP2 * System.Math.Cos(angle.toRad(azimuthAP2))
+            y1 = YA + AP2 * System.Math.Sin(angle.toRad(azimuthAP2))
+            X2 = XC + CP2 * System.Math.Cos(angle.toRad(azimuthCP2))
+            y2 = YC + CP2 * System.Math.Sin(angle.toRad(azimuthCP2))
             XP = (X1 + X2) / 2
             yP = (y1 + y2) / 2
 
@@ -95,7 +95,7 @@ Partial Public Class PntDet
 
             If chkResectionMp.Checked Then
                 ' Text that is not a number throws, which the Catch reports.
-                Dim n As Double = CDbl(txtResectionMB.Text)
+                Dim mB As Double = CDbl(txtResectionMB.Text)
 
                 Dim S1 As Double = angle.headingAngle((yP - YA), (XP - XA))
                 Dim S2 As Double = angle.headingAngle((yP - YB), (XP - XB))
@@ -106,15 +106,15 @@ Partial Public Class PntDet
                 Dim coefA2 As Double = ro / System.Math.Sqrt(System.Math.Pow((XP - XC), 2) + System.Math.Pow((yP - YC), 2)) * System.Math.Sin(angle.toRad(S3)) - ro / System.Math.Sqrt(System.Math.Pow((XP - XB), 2) + System.Math.Pow((yP - YB), 2)) * System.Math.Sin(angle.toRad(S2))
                 Dim coefB1 As Double = (ro / System.Math.Sqrt(System.Math.Pow((XP - XB), 2) + System.Math.Pow((yP - YB), 2)) * System.Math.Cos(angle.toRad(S2)) - ro / System.Math.Sqrt(System.Math.Pow((XP - XA), 2) + System.Math.Pow((yP - YA), 2)) * System.Math.Cos(angle.toRad(S1))) * -1
                 Dim coefB2 As Double = (ro / System.Math.Sqrt(System.Math.Pow((XP - XC), 2) + System.Math.Pow((yP - YC), 2)) * System.Math.Cos(angle.toRad(S3)) - ro / System.Math.Sqrt(System.Math.Pow((XP - XB), 2) + System.Math.Pow((yP - YB), 2)) * System.Math.Cos(angle.toRad(S2))) * -1
-                ' P is the determinant of the two correction equations. If it is zero, the Double
+                ' det is the determinant of the two correction equations. If it is zero, the Double
                 ' divisions below give Infinity or NaN rather than an exception.
-                Dim P As Double = coefA1 * coefB2 - coefA2 * coefB1
+                Dim det As Double = coefA1 * coefB2 - coefA2 * coefB1
 
-                ' Mx = |n|·sqrt(coefB1² + coefB2²)/|P|. For example, coefB1 = 3, coefB2 = 4, P =
-                ' 10 and n = 2 give Mx = 1.
-                Dim Mx As Double = System.Math.Sqrt((1.0 / System.Math.Pow(P, 2)) * (System.Math.Pow(coefB1, 2) + System.Math.Pow(coefB2, 2)) * System.Math.Pow(n, 2))
-                Dim [My] As Double = System.Math.Sqrt((1.0 / System.Math.Pow(P, 2)) * (System.Math.Pow(coefA1, 2) + System.Math.Pow(coefA2, 2)) * System.Math.Pow(n, 2))
-                Dim Mp As Double = System.Math.Sqrt((1.0 / System.Math.Pow(P, 2)) * (System.Math.Pow(coefA1, 2) + System.Math.Pow(coefA2, 2) + System.Math.Pow(coefB1, 2) + System.Math.Pow(coefB2, 2)) * System.Math.Pow(n, 2))
+                ' Mx = |mB|·sqrt(coefB1² + coefB2²)/|det|. For example, coefB1 = 3, coefB2 = 4,
+                ' det = 10 and mB = 2 give Mx = 1.
+                Dim Mx As Double = System.Math.Sqrt((1.0 / System.Math.Pow(det, 2)) * (System.Math.Pow(coefB1, 2) + System.Math.Pow(coefB2, 2)) * System.Math.Pow(mB, 2))
+                Dim [My] As Double = System.Math.Sqrt((1.0 / System.Math.Pow(det, 2)) * (System.Math.Pow(coefA1, 2) + System.Math.Pow(coefA2, 2)) * System.Math.Pow(mB, 2))
+                Dim Mp As Double = System.Math.Sqrt((1.0 / System.Math.Pow(det, 2)) * (System.Math.Pow(coefA1, 2) + System.Math.Pow(coefA2, 2) + System.Math.Pow(coefB1, 2) + System.Math.Pow(coefB2, 2)) * System.Math.Pow(mB, 2))
                 txtResectionMx.Text = FormatNumber(Mx, 2, TriState.True)
                 txtResectionMy.Text = FormatNumber([My], 2, TriState.True)
                 txtResectionMp.Text = FormatNumber(Mp, 2, TriState.True)
@@ -188,7 +188,7 @@ Partial Public Class PntDet
                 Throw New Exception("Координатите на точки A и B съвпадат")
             End If
 
-            Dim dblSAB As Double = CDbl(System.Math.Sqrt(System.Math.Pow((dblReverseXB - dblReverseXA), 2) + System.Math.Pow((dblReverseYB - dblReverseYA), 2)))
+            Dim dblSAB As Double = System.Math.Sqrt(System.Math.Pow((dblReverseXB - dblReverseXA), 2) + System.Math.Pow((dblReverseYB - dblReverseYA), 2))
             Dim dblAAB As Double = angle.headingAngle((dblReverseYB - dblReverseYA), (dblReverseXB - dblReverseXA))
 
             txtReverseSAB.Text = FormatNumber(dblSAB, 3, TriState.True)
@@ -204,8 +204,7 @@ Partial Public Class PntDet
     Private Sub GooglePlus_Click(sender As Object, e As EventArgs) Handles lblGooglePlus.Click
 
         Try
-            Dim urlstr As String = "https://plus.google.com/100000000000000000000"
-            System.Diagnostics.Process.Start(urlstr)
+            System.Diagnostics.Process.Start("https://plus.google.com/100000000000000000000")
         Catch ex As Exception
             MsgBox(ex.Message, , defaultError)
         End Try
