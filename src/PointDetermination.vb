@@ -126,18 +126,16 @@ Public Class PointDetermination
         If (pntC.x = pntB.x And pntC.y = pntB.y) Then Throw New Exception(String.Format(My.Resources.equivalentPoints, "C", "B"))
         If (b1 <= 0 Or b2 <= 0) Then Throw New Exception(My.Resources.invalidAngleValue)
         Dim A As Object = New Angle
-        ' The last letter of a_Aс is not the Latin c; every later use must be spelt with the same
-        ' character or it names another variable.
-        Dim a_Aс As Double = A.headingAngle(pntC.y - pntA.y, pntC.x - pntA.x)
+        Dim a_AC As Double = A.headingAngle(pntC.y - pntA.y, pntC.x - pntA.x)
         Dim sAc As Double = Math.Sqrt((pntC.y - pntA.y) ^ 2 + (pntC.x - pntA.x) ^ 2)
 
-        Dim a_Ap As Double = a_Aс - b2 'Шаг 2. Дирекционный угол лучя "AP"
+        Dim a_Ap As Double = a_AC - b2 'Шаг 2. Дирекционный угол лучя "AP"
         If (a_Ap < 0) Then a_Ap = a_Ap + 400
 
-        Dim a_A_Br As Double
-        If (a_Aс < 200) Then a_A_Br = a_Aс + 200 Else a_A_Br = a_Aс - 200 'Шаг 3. Дирекционный угол лучя "Au'" (на рисунке не указан)
-        Dim a_AvP As Double = a_A_Br + b1
-        If (a_AvP > 400) Then a_AvP = a_AvP - 400
+        Dim a_CA As Double
+        If (a_AC < 200) Then a_CA = a_AC + 200 Else a_CA = a_AC - 200 'Шаг 3. Дирекционный угол лучя "Au'" (на рисунке не указан)
+        Dim a_CP As Double = a_CA + b1
+        If (a_CP > 400) Then a_CP = a_CP - 400
 
         ' Law of sines in triangle A-C-P; sin(b1+b2) stands for the angle at P because in gons
         ' sin(200-x)=sin(x).
@@ -149,8 +147,8 @@ Public Class PointDetermination
         Dim p_x_y(3) As Point 'координаты точки "Р" 
         p_x_y(0).x = pntA.x + (sAP * Math.Cos(A.toRad(a_Ap)))
         p_x_y(0).y = pntA.y + (sAP * Math.Sin(A.toRad(a_Ap)))
-        p_x_y(1).x = pntC.x + (sCP * Math.Cos(A.toRad(a_AvP)))
-        p_x_y(1).y = pntC.y + (sCP * Math.Sin(A.toRad(a_AvP)))
+        p_x_y(1).x = pntC.x + (sCP * Math.Cos(A.toRad(a_CP)))
+        p_x_y(1).y = pntC.y + (sCP * Math.Sin(A.toRad(a_CP)))
 
         ' The midpoint serves as the approximate point for the bearing to B.
         p_x_y(2).x = (p_x_y(0).x + p_x_y(1).x) * 0.5
@@ -160,7 +158,7 @@ Public Class PointDetermination
         Dim a_PB As Double = A.headingAngle((pntB.y - p_x_y(2).y), (pntB.x - p_x_y(2).x))
 
         Dim a_PC As Double
-        If (a_AvP < 200) Then a_PC = a_AvP + 200 Else a_PC = a_AvP - 200
+        If (a_CP < 200) Then a_PC = a_CP + 200 Else a_PC = a_CP - 200
 
         Dim ang_PCB As Double = a_PB - a_PC
         If (ang_PCB < 0) Then ang_PCB = ang_PCB + 400
@@ -171,34 +169,34 @@ Public Class PointDetermination
         Dim ang_PBA As Double = a_PA - a_PB
         If (ang_PBA < 0) Then ang_PBA = ang_PBA + 400
 
-        Dim a_Cp As Double = a_Aс + ang_PCB
-        If (a_Cp > 400) Then a_Cp = a_Cp - 400
+        Dim a_AP2 As Double = a_AC + ang_PCB
+        If (a_AP2 > 400) Then a_AP2 = a_AP2 - 400
 
-        Dim a_BpB2 As Double = a_A_Br - ang_PBA
-        If (a_BpB2 < 0) Then a_BpB2 = a_BpB2 + 400
+        Dim a_CP2 As Double = a_CA - ang_PBA
+        If (a_CP2 < 0) Then a_CP2 = a_CP2 + 400
 
         Dim sAP2 As Double = sAc * Math.Sin(A.toRad(ang_PBA)) / Math.Sin(A.toRad(b1 + b2))
 
         Dim sCP2 As Double = sAc * Math.Sin(A.toRad(ang_PCB)) / Math.Sin(A.toRad(b1 + b2))
 
         Dim c_x_y(2) As Point
-        c_x_y(0).x = pntA.x + (sAP2 * Math.Cos(A.toRad(a_Cp))) 'третье решение задачи обратной засечки 
-        c_x_y(0).y = pntA.y + (sAP2 * Math.Sin(A.toRad(a_Cp)))
-        c_x_y(1).x = pntC.x + (sCP2 * Math.Cos(A.toRad(a_BpB2))) 'четвертое решение задачи обратной засечки
-        c_x_y(1).y = pntC.y + (sCP2 * Math.Sin(A.toRad(a_BpB2)))
+        c_x_y(0).x = pntA.x + (sAP2 * Math.Cos(A.toRad(a_AP2))) 'третье решение задачи обратной засечки 
+        c_x_y(0).y = pntA.y + (sAP2 * Math.Sin(A.toRad(a_AP2)))
+        c_x_y(1).x = pntC.x + (sCP2 * Math.Cos(A.toRad(a_CP2))) 'четвертое решение задачи обратной засечки
+        c_x_y(1).y = pntC.y + (sCP2 * Math.Sin(A.toRad(a_CP2)))
         ' The midpoint of the third and fourth solutions is the point whose errors are estimated.
         c_x_y(2).x = (c_x_y(0).x + c_x_y(1).x) * 0.5
         c_x_y(2).y = (c_x_y(0).y + c_x_y(1).y) * 0.5
 
-        Dim a_AP2 As Double = A.headingAngle(c_x_y(2).y - pntA.y, c_x_y(2).x - pntA.x)
-        Dim a_BP2 As Double = A.headingAngle(c_x_y(2).y - pntB.y, c_x_y(2).x - pntB.x)
-        Dim a_CP2 As Double = A.headingAngle(c_x_y(2).y - pntC.y, c_x_y(2).x - pntC.x)
+        Dim a_AP_res As Double = A.headingAngle(c_x_y(2).y - pntA.y, c_x_y(2).x - pntA.x)
+        Dim a_BP_res As Double = A.headingAngle(c_x_y(2).y - pntB.y, c_x_y(2).x - pntB.x)
+        Dim a_CP_res As Double = A.headingAngle(c_x_y(2).y - pntC.y, c_x_y(2).x - pntC.x)
 
         'коэффициенты эквивалентных уравнений
-        Dim coefA1 As Double = ro / Math.Sqrt((c_x_y(2).x - pntB.x) ^ 2 + (c_x_y(2).y - pntB.y) ^ 2) * Math.Sin(A.toRad(a_BP2)) - ro / Math.Sqrt((c_x_y(2).x - pntA.x) ^ 2 + (c_x_y(2).y - pntA.y) ^ 2) * Math.Sin(A.toRad(a_AP2))
-        Dim coefB1 As Double = ro / Math.Sqrt((c_x_y(2).x - pntC.x) ^ 2 + (c_x_y(2).y - pntC.y) ^ 2) * Math.Sin(A.toRad(a_CP2)) - ro / Math.Sqrt((c_x_y(2).x - pntB.x) ^ 2 + (c_x_y(2).y - pntB.y) ^ 2) * Math.Sin(A.toRad(a_BP2))
-        Dim coefA2 As Double = (ro / Math.Sqrt((c_x_y(2).x - pntB.x) ^ 2 + (c_x_y(2).y - pntB.y) ^ 2) * Math.Cos(A.toRad(a_BP2)) - ro / Math.Sqrt((c_x_y(2).x - pntA.x) ^ 2 + (c_x_y(2).y - pntA.y) ^ 2) * Math.Cos(A.toRad(a_AP2))) * -1
-        Dim coefB2 As Double = (ro / Math.Sqrt((c_x_y(2).x - pntC.x) ^ 2 + (c_x_y(2).y - pntC.y) ^ 2) * Math.Cos(A.toRad(a_CP2)) - ro / Math.Sqrt((c_x_y(2).x - pntB.x) ^ 2 + (c_x_y(2).y - pntB.y) ^ 2) * Math.Cos(A.toRad(a_BP2))) * -1
+        Dim coefA1 As Double = ro / Math.Sqrt((c_x_y(2).x - pntB.x) ^ 2 + (c_x_y(2).y - pntB.y) ^ 2) * Math.Sin(A.toRad(a_BP_res)) - ro / Math.Sqrt((c_x_y(2).x - pntA.x) ^ 2 + (c_x_y(2).y - pntA.y) ^ 2) * Math.Sin(A.toRad(a_AP_res))
+        Dim coefB1 As Double = ro / Math.Sqrt((c_x_y(2).x - pntC.x) ^ 2 + (c_x_y(2).y - pntC.y) ^ 2) * Math.Sin(A.toRad(a_CP_res)) - ro / Math.Sqrt((c_x_y(2).x - pntB.x) ^ 2 + (c_x_y(2).y - pntB.y) ^ 2) * Math.Sin(A.toRad(a_BP_res))
+        Dim coefA2 As Double = (ro / Math.Sqrt((c_x_y(2).x - pntB.x) ^ 2 + (c_x_y(2).y - pntB.y) ^ 2) * Math.Cos(A.toRad(a_BP_res)) - ro / Math.Sqrt((c_x_y(2).x - pntA.x) ^ 2 + (c_x_y(2).y - pntA.y) ^ 2) * Math.Cos(A.toRad(a_AP_res))) * -1
+        Dim coefB2 As Double = (ro / Math.Sqrt((c_x_y(2).x - pntC.x) ^ 2 + (c_x_y(2).y - pntC.y) ^ 2) * Math.Cos(A.toRad(a_CP_res)) - ro / Math.Sqrt((c_x_y(2).x - pntB.x) ^ 2 + (c_x_y(2).y - pntB.y) ^ 2) * Math.Cos(A.toRad(a_BP_res))) * -1
 
         'Знаменатель коэффициентов эквивалентных уравнений 
         Dim det As Double = coefA1 * coefB2 - coefB1 * coefA2
