@@ -8,7 +8,7 @@ Partial Public Class PntDet
 #Region " Controls Declarations "
 #End Region
 
-#Region " ChekCheck"
+#Region " CheckBoxes"
 
     ''' <summary>
     ''' Checking the box lets the user type a mean error into both arc-section boxes, and unchecking

@@ -15,22 +15,22 @@ Partial Public Class PntDet
 
         ' Only two levels are walked: the controls on the selected page, then their children. A
         ' TextBox placed directly on the page, or nested one level deeper, is never checked.
-        For Each tab As Control In MainTab.SelectedTab.Controls
-            For Each childControl As Control In tab.Controls
+        For Each ctl As Control In MainTab.SelectedTab.Controls
+            For Each childControl As Control In ctl.Controls
 
                 If TypeOf childControl Is TextBox Then
-                    Dim txtBox2 As TextBox = CType(childControl, TextBox)
+                    Dim txtBox As TextBox = CType(childControl, TextBox)
                     ' Read-only boxes are skipped so that result fields never block a solve.
-                    If txtBox2.ReadOnly = False Then
+                    If txtBox.ReadOnly = False Then
                         ' "Or" evaluates both sides. IsNumeric("") is already False, so either
                         ' test alone catches a blank box.
-                        If txtBox2.Text = "" Or Not IsNumeric(txtBox2.Text) Then
-                            txtBox2.BackColor = Color.Aqua
+                        If txtBox.Text = "" Or Not IsNumeric(txtBox.Text) Then
+                            txtBox.BackColor = Color.Aqua
                             errors = True
                         Else
                             ' Color.Empty puts back the default colour. This clears a highlight
                             ' left by an earlier failed check once the input has been corrected.
-                            txtBox2.BackColor = Color.Empty
+                            txtBox.BackColor = Color.Empty
                         End If
                     End If
                 End If
